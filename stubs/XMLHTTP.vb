@@ -1,0 +1,2 @@
+Public Class XMLHTTP
+End Class
