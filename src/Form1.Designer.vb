@@ -84,6 +84,7 @@ Partial Class Form1
         Me.Personal02ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Personal03ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PegarTextoPersonalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CómoIntroducirlosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
@@ -500,7 +501,7 @@ Partial Class Form1
         '
         'PersonalesToolStripMenuItem
         '
-        Me.PersonalesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Personal01ToolStripMenuItem, Me.Personal02ToolStripMenuItem, Me.Personal03ToolStripMenuItem, Me.ToolStripSeparator4, Me.CómoIntroducirlosToolStripMenuItem})
+        Me.PersonalesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Personal01ToolStripMenuItem, Me.Personal02ToolStripMenuItem, Me.Personal03ToolStripMenuItem, Me.ToolStripSeparator4, Me.PegarTextoPersonalToolStripMenuItem, Me.CómoIntroducirlosToolStripMenuItem})
         Me.PersonalesToolStripMenuItem.Name = "PersonalesToolStripMenuItem"
         Me.PersonalesToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
         Me.PersonalesToolStripMenuItem.Text = "Personales"
@@ -527,6 +528,12 @@ Partial Class Form1
         '
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(180, 6)
+        '
+        'PegarTextoPersonalToolStripMenuItem
+        '
+        Me.PegarTextoPersonalToolStripMenuItem.Name = "PegarTextoPersonalToolStripMenuItem"
+        Me.PegarTextoPersonalToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.PegarTextoPersonalToolStripMenuItem.Text = "Pegar un texto personal..."
         '
         'CómoIntroducirlosToolStripMenuItem
         '
@@ -756,6 +763,7 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CómoIntroducirlosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PegarTextoPersonalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Examen00CostesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Color1 As System.Windows.Forms.ColorDialog
     Friend WithEvents Color2 As System.Windows.Forms.ColorDialog

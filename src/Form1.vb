@@ -426,6 +426,10 @@ Public Class Form1
         End If
     End Sub
 
+    Private Sub PegarTextoPersonalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PegarTextoPersonalToolStripMenuItem.Click
+        personal_text.Show()
+    End Sub
+
     Private Sub Examen03AntivirusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Examen03AntivirusToolStripMenuItem.Click
         txtlee.Text = config_array(14)
     End Sub
