@@ -230,10 +230,10 @@ Public Class Form1
             segundero += 1
             ' segundo wraps for the display. segundero never wraps; it is the running total used
             ' as the divisor in cpm and wpm.
-            If segundo = 59 Then
+            If segundo = 60 Then
                 segundo = 0
                 minuto += 1
-                If minuto = 59 Then
+                If minuto = 60 Then
                     minuto = 0
                     hora += 1
                 End If
