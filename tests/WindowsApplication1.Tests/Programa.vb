@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Starts the program's main window as My.Application does, and acts on it as a user would.
 Friend Module Programa
 

@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-
 ' One test a job of the program, through the menus and boxes a user works with.
 <Collection("Programa")>
 Public Class TrabajosTests
