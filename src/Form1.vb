@@ -319,13 +319,14 @@ Public Class Form1
 
         version_u = config_array(0)
         ' A new version is offered only when the reply differs from config_array(0) and is exactly
-        ' 3 characters long. Every other reply reports the version as up to date.
+        ' 3 characters long. A longer reply means the connection failed; any other reports the
+        ' version as up to date.
         If res <> version_u And Len(res) = 3 Then
             If MsgBox("Nueva versión " & res & " disponible" & Chr(10) & "¿Descargar ahora?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Nueva versión encontrada") = MsgBoxResult.Yes Then
                 Process.Start("http://www.fenvafen.info/archivos/index.php?action=list&dir=Demos/Mecanografia&order=name&srt=yes")
-            ElseIf Len(res) > 3 Then
-                MsgBox("La conexión a internet falló", MsgBoxStyle.Critical, "Error")
             End If
+        ElseIf Len(res) > 3 Then
+            MsgBox("La conexión a internet falló", MsgBoxStyle.Critical, "Error")
         Else
             MsgBox("Tu versión está actualizada", MsgBoxStyle.Information, "Actualización")
         End If

@@ -7,7 +7,7 @@ Friend Module Programa
         For Each abierto As Form In New ArrayList(Application.OpenForms)
             abierto.Dispose()
         Next
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "sos_" & Guid.NewGuid().ToString("N"))
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "prueba_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(carpeta)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "config.dat"), Path.Combine(carpeta, "config.dat"))
         ChDir(carpeta)

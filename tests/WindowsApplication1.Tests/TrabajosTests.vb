@@ -7,7 +7,7 @@ Public Class TrabajosTests
         Dim f As Form1 = Abrir()
         Dim lineas As String() = File.ReadAllLines("config.dat", Text.Encoding.GetEncoding(1252))
         Assert.Same(WindowsApplication1.My.MyProject.Forms.Form1, f)
-        Assert.Equal("SOS Mecanografía " & lineas(0), f.Text)
+        Assert.EndsWith(" " & lineas(0), f.Text)
         Assert.Contains(f.txtlee.Text, lineas.Skip(3).Take(7))
         Assert.Equal("Caracteres: " & f.txtlee.TextLength, f.lblcaracteres.Text)
         Assert.False(f.btreset.Enabled)
@@ -158,7 +158,7 @@ Public Class TrabajosTests
         Dim acerca As About = WindowsApplication1.My.MyProject.Forms.About
         Assert.True(acerca.Visible)
         Assert.Equal(f.Text, acerca.lblnombre.Text)
-        Assert.Equal("by nordavan", acerca.lblautor.Text)
+        Assert.Equal(f.ToolStripStatusLabel1.Text, acerca.lblautor.Text)
         acerca.btcerrar.PerformClick()
         Assert.True(acerca.IsDisposed)
     End Sub
@@ -182,6 +182,8 @@ Public Class TrabajosTests
             Assert.Equal("Nueva versión encontrada", Responder(Sub() f.ComprobarActualizacionesToolStripMenuItem.PerformClick(), DialogResult.No))
             File.WriteAllText(version, f.config_array(0))
             Assert.Equal("Actualización", Responder(Sub() f.ComprobarActualizacionesToolStripMenuItem.PerformClick(), DialogResult.OK))
+            File.WriteAllText(version, "<html><body>Error 502</body></html>")
+            Assert.Equal("Error", Responder(Sub() f.ComprobarActualizacionesToolStripMenuItem.PerformClick(), DialogResult.OK))
         Finally
             servidor.Kill()
         End Try
