@@ -23,6 +23,9 @@ Public Class Form1
 
     Private Sub txtescribe_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtescribe.TextChanged
         btreset.Enabled = True
+        ' An empty text leaves nothing to type or count: MaxLength 0 would lift the limit and the
+        ' figures would divide by zero.
+        If Len(txtlee.Text) = 0 Then Exit Sub
         ' Reapplied on every change so the limit set by the stop-on-error option is lifted again.
         txtescribe.MaxLength = (Len(txtlee.Text))
         Timer1.Enabled = True
@@ -34,12 +37,13 @@ Public Class Form1
 
         tsbarra.Step = 1
         ' Maximum is set before Value because a Value above Maximum throws
-        ' ArgumentOutOfRangeException. Once the bar is full it is left as is.
+        ' ArgumentOutOfRangeException, and a text picked while typing may be shorter than what is
+        ' typed. Once the bar is full it is left as is.
         If tsbarra.Value = Len(txtlee.Text) Then
             tsbarra.Value = tsbarra.Value
         Else
             tsbarra.Maximum = Len(txtlee.Text)
-            tsbarra.Value = Len(txtescribe.Text)
+            tsbarra.Value = Math.Min(Len(txtescribe.Text), tsbarra.Maximum)
         End If
 
         ' MaxLength keeps input from passing this length, so the final rates are computed here.
@@ -149,12 +153,12 @@ Public Class Form1
         lblcaracteres.Text = "Caracteres: " & cuenta2
     End Sub
     ''' <summary>
-    ''' Example: 150 characters in 90 s gives 100. segundero must be above 0, because the Infinity
-    ''' from dividing by 0 cannot convert to Integer and throws OverflowException.
+    ''' Example: 150 characters in 90 s gives 100. A text done within the first second counts as
+    ''' one second, since dividing by 0 cannot convert to Integer and throws OverflowException.
     ''' </summary>
     Public Function cpm() As Integer
         Dim total As Integer = Len(txtescribe.Text) * 60
-        cpm = total / segundero
+        cpm = total / Math.Max(segundero, 1)
 
     End Function
     ''' <summary>
@@ -171,7 +175,7 @@ Public Class Form1
             End If
         Next i
 
-        Dim total As Integer = (cuenta * 60) / segundero
+        Dim total As Integer = (cuenta * 60) / Math.Max(segundero, 1)
         Return total
 
     End Function
@@ -258,6 +262,7 @@ Public Class Form1
         minuto = 0
         segundo = 0
         segundero = 0
+        milisegundo = 0
         mostrarTiempo()
         txtescribe.Text = ""
         Timer1.Enabled = False
@@ -310,10 +315,15 @@ Public Class Form1
         Dim version_u As String
 
         ' Late-bound COM object. Passing False to Open makes the request synchronous, so the form
-        ' is frozen until the reply arrives.
+        ' is frozen until the reply arrives. An unreachable site makes Send throw.
         web = CreateObject("MSXML2.XMLHTTP")
         web.Open("GET", "http://www.fenvafen.info/archivos/files/demos/mecanografia/version.txt", False)
-        web.Send()
+        Try
+            web.Send()
+        Catch ex As Exception
+            MsgBox("La conexión a internet falló", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         res = web.ResponseText()
         web = Nothing
 

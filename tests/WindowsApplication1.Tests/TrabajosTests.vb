@@ -28,6 +28,10 @@ Public Class TrabajosTests
         Assert.False(f.Timer1.Enabled)
         Assert.Equal("CPM: " & Len(texto) * 2, f.lblcpm.Text)
         Assert.Equal("WPM: " & (texto.Split(" "c).Length - 1) * 2, f.lblwpm.Text)
+        ' The whole text pasted within the first second counts as done in one second.
+        f.btreset.PerformClick()
+        f.txtescribe.Text = texto
+        Assert.Equal("CPM: " & Len(texto) * 60, f.lblcpm.Text)
     End Sub
 
     <Fact>
@@ -76,6 +80,12 @@ Public Class TrabajosTests
             Assert.Equal(lineas(entrada.Value), f.txtlee.Text)
             Assert.Equal("Caracteres: " & Len(lineas(entrada.Value)), f.lblcaracteres.Text)
         Next
+        ' A shorter text picked while typing: deleting a character keeps the bar within it.
+        f.DifícilToolStripMenuItem.PerformClick()
+        Teclear(f, f.txtlee.Text.Substring(0, 60))
+        f.FácilToolStripMenuItem1.PerformClick()
+        Retroceso(f)
+        Assert.Equal(Len(lineas(3)), f.tsbarra.Value)
     End Sub
 
     <Fact>
@@ -84,6 +94,13 @@ Public Class TrabajosTests
         Dim titulo As String = Responder(Sub() f.Personal02ToolStripMenuItem.PerformClick(), DialogResult.No)
         Assert.Equal("Textos Personales", titulo)
         Assert.Equal("TODAVIA NO HAS PEGADO TU TEXTO, EDITA EL ARCHIVO CONFIG.DAT", f.txtlee.Text)
+        ' An empty slot: typing there starts no clock, and starting again clears it.
+        f.config_array(23) = ""
+        Assert.Equal("Textos Personales", Responder(Sub() f.Personal01ToolStripMenuItem.PerformClick(), DialogResult.No))
+        Teclear(f, "abc")
+        Assert.False(f.Timer1.Enabled)
+        f.btreset.PerformClick()
+        Assert.Equal("", f.txtescribe.Text)
     End Sub
 
     <Fact>
@@ -187,6 +204,9 @@ Public Class TrabajosTests
         Finally
             servidor.Kill()
         End Try
+        ' With the site gone, the failed connection is reported.
+        servidor.WaitForExit()
+        Assert.Equal("Error", Responder(Sub() f.ComprobarActualizacionesToolStripMenuItem.PerformClick(), DialogResult.OK))
     End Sub
 
     <Fact>
