@@ -74,11 +74,11 @@ Partial Class Form1
         Me.DifícilToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.OtrosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Otros01ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Otros02ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Otros03ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Otros04ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Otros05ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PersonalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Personal01ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Personal02ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -464,40 +464,40 @@ Partial Class Form1
         '
         'OtrosToolStripMenuItem
         '
-        Me.OtrosToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8})
+        Me.OtrosToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Otros01ToolStripMenuItem, Me.Otros02ToolStripMenuItem, Me.Otros03ToolStripMenuItem, Me.Otros04ToolStripMenuItem, Me.Otros05ToolStripMenuItem})
         Me.OtrosToolStripMenuItem.Name = "OtrosToolStripMenuItem"
         Me.OtrosToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
         Me.OtrosToolStripMenuItem.Text = "Otros"
         '
-        'ToolStripMenuItem3
+        'Otros01ToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem3.Text = "01"
+        Me.Otros01ToolStripMenuItem.Name = "Otros01ToolStripMenuItem"
+        Me.Otros01ToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.Otros01ToolStripMenuItem.Text = "01"
         '
-        'ToolStripMenuItem5
+        'Otros02ToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem5.Text = "02"
+        Me.Otros02ToolStripMenuItem.Name = "Otros02ToolStripMenuItem"
+        Me.Otros02ToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.Otros02ToolStripMenuItem.Text = "02"
         '
-        'ToolStripMenuItem6
+        'Otros03ToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem6.Text = "03"
+        Me.Otros03ToolStripMenuItem.Name = "Otros03ToolStripMenuItem"
+        Me.Otros03ToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.Otros03ToolStripMenuItem.Text = "03"
         '
-        'ToolStripMenuItem7
+        'Otros04ToolStripMenuItem
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem7.Text = "04"
+        Me.Otros04ToolStripMenuItem.Name = "Otros04ToolStripMenuItem"
+        Me.Otros04ToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.Otros04ToolStripMenuItem.Text = "04"
         '
-        'ToolStripMenuItem8
+        'Otros05ToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem8.Text = "05"
+        Me.Otros05ToolStripMenuItem.Name = "Otros05ToolStripMenuItem"
+        Me.Otros05ToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.Otros05ToolStripMenuItem.Text = "05"
         '
         'PersonalesToolStripMenuItem
         '
@@ -730,11 +730,11 @@ Partial Class Form1
     Friend WithEvents lblerror As System.Windows.Forms.Label
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents OtrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Otros01ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Otros02ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Otros03ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Otros04ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Otros05ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SugerenciasYoErroresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PersonalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -70,7 +70,7 @@ Public Class TrabajosTests
         Dim lineas As String() = File.ReadAllLines("config.dat", Text.Encoding.GetEncoding(1252))
         Dim entradas As New Dictionary(Of ToolStripMenuItem, Integer) From {
             {f.FácilToolStripMenuItem1, 3}, {f.MedioToolStripMenuItem1, 4}, {f.DifícilToolStripMenuItem, 5},
-            {f.ToolStripMenuItem3, 6}, {f.ToolStripMenuItem5, 7}, {f.ToolStripMenuItem6, 8}, {f.ToolStripMenuItem7, 9}, {f.ToolStripMenuItem8, 10},
+            {f.Otros01ToolStripMenuItem, 6}, {f.Otros02ToolStripMenuItem, 7}, {f.Otros03ToolStripMenuItem, 8}, {f.Otros04ToolStripMenuItem, 9}, {f.Otros05ToolStripMenuItem, 10},
             {f.Examen01ToolStripMenuItem, 12}, {f.Exámen02ToolStripMenuItem, 13}, {f.Examen03AntivirusToolStripMenuItem, 14},
             {f.Examen04ESIToolStripMenuItem, 15}, {f.Examen05FacturaciónEToolStripMenuItem, 16}, {f.Examen06TxakoliToolStripMenuItem, 17},
             {f.Examen07ClimaToolStripMenuItem, 18}, {f.Examen00CostesToolStripMenuItem, 19}, {f.Examen08ResultaEvidenteToolStripMenuItem, 20},
