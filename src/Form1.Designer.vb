@@ -93,7 +93,7 @@ Partial Class Form1
         Me.OpcionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.chkstopmenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColoresToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ColoresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ColorDeLosErroresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColorDeLosAciertosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColorearElFondoDelTextoAnteErroresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SOSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -104,8 +104,8 @@ Partial Class Form1
         Me.ComprobarActualizacionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SugerenciasYoErroresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AcercaDeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Color1 = New System.Windows.Forms.ColorDialog()
-        Me.Color2 = New System.Windows.Forms.ColorDialog()
+        Me.ColorErrores = New System.Windows.Forms.ColorDialog()
+        Me.ColorAciertos = New System.Windows.Forms.ColorDialog()
         Me.Color3 = New System.Windows.Forms.ColorDialog()
         Me.StatusStrip1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -582,16 +582,16 @@ Partial Class Form1
         '
         'ColoresToolStripMenuItem1
         '
-        Me.ColoresToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColoresToolStripMenuItem, Me.ColorDeLosAciertosToolStripMenuItem, Me.ColorearElFondoDelTextoAnteErroresToolStripMenuItem})
+        Me.ColoresToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColorDeLosErroresToolStripMenuItem, Me.ColorDeLosAciertosToolStripMenuItem, Me.ColorearElFondoDelTextoAnteErroresToolStripMenuItem})
         Me.ColoresToolStripMenuItem1.Name = "ColoresToolStripMenuItem1"
         Me.ColoresToolStripMenuItem1.Size = New System.Drawing.Size(243, 22)
         Me.ColoresToolStripMenuItem1.Text = "Colores"
         '
-        'ColoresToolStripMenuItem
+        'ColorDeLosErroresToolStripMenuItem
         '
-        Me.ColoresToolStripMenuItem.Name = "ColoresToolStripMenuItem"
-        Me.ColoresToolStripMenuItem.Size = New System.Drawing.Size(277, 22)
-        Me.ColoresToolStripMenuItem.Text = "Color de los errores"
+        Me.ColorDeLosErroresToolStripMenuItem.Name = "ColorDeLosErroresToolStripMenuItem"
+        Me.ColorDeLosErroresToolStripMenuItem.Size = New System.Drawing.Size(277, 22)
+        Me.ColorDeLosErroresToolStripMenuItem.Text = "Color de los errores"
         '
         'ColorDeLosAciertosToolStripMenuItem
         '
@@ -765,10 +765,10 @@ Partial Class Form1
     Friend WithEvents CómoIntroducirlosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PegarTextoPersonalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Examen00CostesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Color1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents Color2 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ColorErrores As System.Windows.Forms.ColorDialog
+    Friend WithEvents ColorAciertos As System.Windows.Forms.ColorDialog
     Friend WithEvents ColoresToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ColoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDeLosErroresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorDeLosAciertosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Color3 As System.Windows.Forms.ColorDialog
     Friend WithEvents ColorearElFondoDelTextoAnteErroresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -70,7 +70,7 @@ Public Class Form1
                 With txtlee
                     .SelectionStart = a - 1    'punto de partida Seleccionamos el proximo caracter en verde
                     .SelectionLength = 1       'vamos un caracter hacia adelante
-                    .SelectionColor = Color2.Color
+                    .SelectionColor = ColorAciertos.Color
 
                     .SelectionStart = Len(txtescribe.Text) 'quitamos la seleccion, volvemos a la ultimo punto de partida
                     .SelectionLength = 1
@@ -91,7 +91,7 @@ Public Class Form1
                 With txtlee
                     .SelectionStart = a - 1    'punto de partida Seleccionamos el proximo caracter en rojo
                     .SelectionLength = 1       'vamos un caracter hacia adelante
-                    .SelectionColor = Color1.Color
+                    .SelectionColor = ColorErrores.Color
                     .SelectionStart = Len(txtescribe.Text) 'quitamos la seleccion, volvemos a la ultimo punto de partida
                     .SelectionLength = 1
                     .ScrollToCaret()
@@ -130,10 +130,10 @@ Public Class Form1
         contar()
         txtescribe.Select()
         btreset.Enabled = False
-        Color1.Color = Color.Red
-        ColoresToolStripMenuItem.ForeColor = Color1.Color
-        Color2.Color = Color.Green
-        ColorDeLosAciertosToolStripMenuItem.ForeColor = Color2.Color
+        ColorErrores.Color = Color.Red
+        ColorDeLosErroresToolStripMenuItem.ForeColor = ColorErrores.Color
+        ColorAciertos.Color = Color.Green
+        ColorDeLosAciertosToolStripMenuItem.ForeColor = ColorAciertos.Color
     End Sub
     ''' <summary>
     ''' Words are spaces + 1. Example: "hola que tal" gives 3; an empty text still shows 1, and a
@@ -507,14 +507,14 @@ Public Class Form1
         txtlee.Text = config_array(20)
     End Sub
 
-    Private Sub ColoresToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColoresToolStripMenuItem.Click
+    Private Sub ColorDeLosErroresToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorDeLosErroresToolStripMenuItem.Click
         ' On Cancel the dialog keeps its previous Color, so the menu colour stays in step.
-        Color1.ShowDialog()
-        ColoresToolStripMenuItem.ForeColor = Color1.Color
+        ColorErrores.ShowDialog()
+        ColorDeLosErroresToolStripMenuItem.ForeColor = ColorErrores.Color
     End Sub
 
     Private Sub ColorDeLosAciertosToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorDeLosAciertosToolStripMenuItem.Click
-        Color2.ShowDialog()
-        ColorDeLosAciertosToolStripMenuItem.ForeColor = Color2.Color
+        ColorAciertos.ShowDialog()
+        ColorDeLosAciertosToolStripMenuItem.ForeColor = ColorAciertos.Color
     End Sub
 End Class

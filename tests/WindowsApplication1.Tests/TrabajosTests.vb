@@ -137,9 +137,9 @@ Public Class TrabajosTests
         Dim f As Form1 = Abrir()
         f.chkstopmenu.PerformClick()
         f.ColorearElFondoDelTextoAnteErroresToolStripMenuItem.PerformClick()
-        Responder(Sub() f.ColoresToolStripMenuItem.PerformClick(), DialogResult.OK, Sub() f.Color1.Color = Color.Blue)
-        Responder(Sub() f.ColorDeLosAciertosToolStripMenuItem.PerformClick(), DialogResult.OK, Sub() f.Color2.Color = Color.Purple)
-        Assert.Equal(Color.Blue, f.ColoresToolStripMenuItem.ForeColor)
+        Responder(Sub() f.ColorDeLosErroresToolStripMenuItem.PerformClick(), DialogResult.OK, Sub() f.ColorErrores.Color = Color.Blue)
+        Responder(Sub() f.ColorDeLosAciertosToolStripMenuItem.PerformClick(), DialogResult.OK, Sub() f.ColorAciertos.Color = Color.Purple)
+        Assert.Equal(Color.Blue, f.ColorDeLosErroresToolStripMenuItem.ForeColor)
         Assert.Equal(Color.Purple, f.ColorDeLosAciertosToolStripMenuItem.ForeColor)
 
         Teclear(f, f.txtlee.Text.Substring(0, 1) & "#")
