@@ -26,21 +26,21 @@ Partial Class personal_text
         Me.opt3 = New System.Windows.Forms.RadioButton
         Me.opt2 = New System.Windows.Forms.RadioButton
         Me.opt1 = New System.Windows.Forms.RadioButton
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btguardar = New System.Windows.Forms.Button
         Me.GB1 = New System.Windows.Forms.GroupBox
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.txtpersonal = New System.Windows.Forms.TextBox
+        Me.btcerrar = New System.Windows.Forms.Button
         Me.GB2.SuspendLayout()
         Me.GB1.SuspendLayout()
         Me.SuspendLayout()
         '
         'GB2
         '
-        Me.GB2.Controls.Add(Me.Button1)
+        Me.GB2.Controls.Add(Me.btcerrar)
         Me.GB2.Controls.Add(Me.opt3)
         Me.GB2.Controls.Add(Me.opt2)
         Me.GB2.Controls.Add(Me.opt1)
-        Me.GB2.Controls.Add(Me.Button3)
+        Me.GB2.Controls.Add(Me.btguardar)
         Me.GB2.Enabled = False
         Me.GB2.Location = New System.Drawing.Point(12, 273)
         Me.GB2.Name = "GB2"
@@ -82,18 +82,18 @@ Partial Class personal_text
         Me.opt1.Text = "Personal 01"
         Me.opt1.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btguardar
         '
-        Me.Button3.Location = New System.Drawing.Point(132, 30)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(126, 81)
-        Me.Button3.TabIndex = 6
-        Me.Button3.Text = "Guardar"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btguardar.Location = New System.Drawing.Point(132, 30)
+        Me.btguardar.Name = "btguardar"
+        Me.btguardar.Size = New System.Drawing.Size(126, 81)
+        Me.btguardar.TabIndex = 6
+        Me.btguardar.Text = "Guardar"
+        Me.btguardar.UseVisualStyleBackColor = True
         '
         'GB1
         '
-        Me.GB1.Controls.Add(Me.TextBox1)
+        Me.GB1.Controls.Add(Me.txtpersonal)
         Me.GB1.Location = New System.Drawing.Point(12, 12)
         Me.GB1.Name = "GB1"
         Me.GB1.Size = New System.Drawing.Size(432, 255)
@@ -101,22 +101,22 @@ Partial Class personal_text
         Me.GB1.TabStop = False
         Me.GB1.Text = "Pega tu texto aquí y guárdalo"
         '
-        'TextBox1
+        'txtpersonal
         '
-        Me.TextBox1.Location = New System.Drawing.Point(6, 19)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(420, 230)
-        Me.TextBox1.TabIndex = 1
+        Me.txtpersonal.Location = New System.Drawing.Point(6, 19)
+        Me.txtpersonal.Multiline = True
+        Me.txtpersonal.Name = "txtpersonal"
+        Me.txtpersonal.Size = New System.Drawing.Size(420, 230)
+        Me.txtpersonal.TabIndex = 1
         '
-        'Button1
+        'btcerrar
         '
-        Me.Button1.Location = New System.Drawing.Point(279, 30)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(126, 81)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "Cerrar"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btcerrar.Location = New System.Drawing.Point(279, 30)
+        Me.btcerrar.Name = "btcerrar"
+        Me.btcerrar.Size = New System.Drawing.Size(126, 81)
+        Me.btcerrar.TabIndex = 10
+        Me.btcerrar.Text = "Cerrar"
+        Me.btcerrar.UseVisualStyleBackColor = True
         '
         'personal_text
         '
@@ -139,11 +139,11 @@ Partial Class personal_text
 
     End Sub
     Friend WithEvents GB2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btguardar As System.Windows.Forms.Button
     Friend WithEvents opt3 As System.Windows.Forms.RadioButton
     Friend WithEvents opt2 As System.Windows.Forms.RadioButton
     Friend WithEvents opt1 As System.Windows.Forms.RadioButton
     Friend WithEvents GB1 As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txtpersonal As System.Windows.Forms.TextBox
+    Friend WithEvents btcerrar As System.Windows.Forms.Button
 End Class

@@ -1,19 +1,19 @@
 Public Class personal_text
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub txtpersonal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpersonal.TextChanged
         ' The save panel starts disabled and stays enabled after any edit, even if the box is
         ' cleared.
         GB2.Enabled = True
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btcerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btcerrar.Click
         Me.Close()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btguardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btguardar.Click
         If opt1.Checked = True Or opt2.Checked = True Or opt3.Checked = True Then
             ' config.dat holds one entry a line, so line breaks in the text become spaces.
-            Dim texto As String = Replace(Replace(Replace(TextBox1.Text, vbCrLf, " "), vbLf, " "), vbCr, " ")
+            Dim texto As String = Replace(Replace(Replace(txtpersonal.Text, vbCrLf, " "), vbLf, " "), vbCr, " ")
             ' Personal 01-03 are lines 23-25, the indices Form1 reads them from.
             Dim linea As Integer = 23
             If opt2.Checked = True Then linea = 24

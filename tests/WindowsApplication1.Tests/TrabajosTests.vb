@@ -110,9 +110,9 @@ Public Class TrabajosTests
         f.PegarTextoPersonalToolStripMenuItem.PerformClick()
         Dim p As personal_text = WindowsApplication1.My.MyProject.Forms.personal_text
         Assert.True(p.Visible)
-        p.TextBox1.Text = "Mañana iré" & vbCrLf & "al médico."
+        p.txtpersonal.Text = "Mañana iré" & vbCrLf & "al médico."
         p.opt2.Checked = True
-        p.Button3.PerformClick()
+        p.btguardar.PerformClick()
 
         f.Personal02ToolStripMenuItem.PerformClick()
         Assert.Equal("Mañana iré al médico.", f.txtlee.Text)
@@ -127,8 +127,8 @@ Public Class TrabajosTests
         Dim antes As Byte() = File.ReadAllBytes("config.dat")
         f.PegarTextoPersonalToolStripMenuItem.PerformClick()
         Dim p As personal_text = WindowsApplication1.My.MyProject.Forms.personal_text
-        p.TextBox1.Text = "Un texto"
-        Assert.Equal("Aviso", Responder(Sub() p.Button3.PerformClick(), DialogResult.OK))
+        p.txtpersonal.Text = "Un texto"
+        Assert.Equal("Aviso", Responder(Sub() p.btguardar.PerformClick(), DialogResult.OK))
         Assert.Equal(antes, File.ReadAllBytes("config.dat"))
     End Sub
 
