@@ -26,7 +26,7 @@ Partial Class Form1
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.tsbarra = New System.Windows.Forms.ToolStripProgressBar()
         Me.tstime = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.tsautor = New System.Windows.Forms.ToolStripStatusLabel()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.lblcompletado = New System.Windows.Forms.Label()
@@ -138,7 +138,7 @@ Partial Class Form1
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbarra, Me.tstime, Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbarra, Me.tstime, Me.tsautor})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 303)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(759, 22)
@@ -161,15 +161,15 @@ Partial Class Form1
         Me.tstime.Spring = True
         Me.tstime.Text = "Tiempo:"
         '
-        'ToolStripStatusLabel1
+        'tsautor
         '
-        Me.ToolStripStatusLabel1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripStatusLabel1.Enabled = False
-        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
-        Me.ToolStripStatusLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(171, 17)
-        Me.ToolStripStatusLabel1.Spring = True
-        Me.ToolStripStatusLabel1.Text = "by nordavan"
+        Me.tsautor.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsautor.Enabled = False
+        Me.tsautor.Name = "tsautor"
+        Me.tsautor.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.tsautor.Size = New System.Drawing.Size(171, 17)
+        Me.tsautor.Spring = True
+        Me.tsautor.Text = "by nordavan"
         '
         'GroupBox1
         '
@@ -728,7 +728,7 @@ Partial Class Form1
     Friend WithEvents lblcpm As System.Windows.Forms.Label
     Friend WithEvents lblcompletado As System.Windows.Forms.Label
     Friend WithEvents lblerror As System.Windows.Forms.Label
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsautor As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents OtrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Otros01ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Otros02ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -175,7 +175,7 @@ Public Class TrabajosTests
         Dim acerca As About = WindowsApplication1.My.MyProject.Forms.About
         Assert.True(acerca.Visible)
         Assert.Equal(f.Text, acerca.lblnombre.Text)
-        Assert.Equal(f.ToolStripStatusLabel1.Text, acerca.lblautor.Text)
+        Assert.Equal(f.tsautor.Text, acerca.lblautor.Text)
         acerca.btcerrar.PerformClick()
         Assert.True(acerca.IsDisposed)
     End Sub
