@@ -27,7 +27,7 @@ Public Class Form1
         ' figures would divide by zero.
         If Len(txtlee.Text) = 0 Then Exit Sub
         ' Reapplied on every change so the limit set by the stop-on-error option is lifted again.
-        txtescribe.MaxLength = (Len(txtlee.Text))
+        txtescribe.MaxLength = Len(txtlee.Text)
         Timer1.Enabled = True
 
         ' Example: 25 of 200 characters typed gives 12.5 after FormatNumber.
@@ -149,8 +149,7 @@ Public Class Form1
         Next i
         lblpalabras.Text = "Palabras: " & cuenta
 
-        Dim cuenta2 As Integer = Len(txtlee.Text)
-        lblcaracteres.Text = "Caracteres: " & cuenta2
+        lblcaracteres.Text = "Caracteres: " & Len(txtlee.Text)
     End Sub
     ''' <summary>
     ''' Example: 150 characters in 90 s gives 100. A text done within the first second counts as
@@ -332,7 +331,7 @@ Public Class Form1
         ' 3 characters long. A longer reply means the connection failed; any other reports the
         ' version as up to date.
         If res <> version_u And Len(res) = 3 Then
-            If MsgBox("Nueva versión " & res & " disponible" & Chr(10) & "¿Descargar ahora?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Nueva versión encontrada") = MsgBoxResult.Yes Then
+            If MsgBox("Nueva versión " & res & " disponible" & vbLf & "¿Descargar ahora?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Nueva versión encontrada") = MsgBoxResult.Yes Then
                 Process.Start("http://www.fenvafen.info/archivos/index.php?action=list&dir=Demos/Mecanografia&order=name&srt=yes")
             End If
         ElseIf Len(res) > 3 Then
